@@ -55,6 +55,9 @@ Partial Public Class Form1
             Case "کرمان"
                 lst(ListBox8_8)
                 l = ListBox8
+            Case "کردستان"
+                lst(ListBox9_9)
+                l = ListBox9
             Case "قم"
                 lst(ListBox10_10)
                 l = ListBox10

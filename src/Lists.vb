@@ -210,7 +210,7 @@ Public Class Lists
         ' Label2's text carries the copy mode to Form2: "Yes" from the copy-all item here, "No"
         ' from the selected-rows item.
         Form2.Label2.Text = "Yes"
-        ' Nothing in this form enables it again.
+        ' Form2 enables it again when it closes.
         Me.Enabled = False
     End Sub
 
