@@ -237,11 +237,13 @@ Public Class Lists
                 Next
                 sa &= vbNewLine
             Next
-            ' Passing False overwrites any existing file instead of appending to it.
+            ' Passing False overwrites any existing file instead of appending to it. Err is cleared
+            ' first so that only a failed write, not a skipped column, reports the file unsaved.
+            Err.Clear()
             My.Computer.FileSystem.WriteAllText(SaveFileDialog1.FileName, sa, False)
-            ' 64 shows the information icon, 1048576 sets right-to-left reading and 524288
-            ' right-aligns the text.
-            MsgBox("ذخیره شد", 64 + 1048576 + 524288, "ذخیره")
+            ' 64 shows the information icon, 16 the error icon, 1048576 sets right-to-left reading
+            ' and 524288 right-aligns the text.
+            If Err.Number = 0 Then MsgBox("ذخیره شد", 64 + 1048576 + 524288, "ذخیره") Else MsgBox("ذخیره نشد", 16 + 1048576 + 524288, "ذخیره")
         End If
     End Sub
 End Class

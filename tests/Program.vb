@@ -46,7 +46,7 @@ Friend Module Program
     End Sub
 
     ''' <summary>
-    ''' From a timer on the UI thread, accepts every modal window that opens, as a user pressing
+    ''' From a timer on the UI thread, accepts every modal window each time it opens, as a user pressing
     ''' its default button would, and returns the text each one showed.
     ''' </summary>
     Function AnswerDialogs() As List(Of String)
@@ -54,11 +54,12 @@ Friend Module Program
         Dim timer As New Timer With {.Interval = 100}
         AddHandler timer.Tick,
             Sub()
+                shown.RemoveAll(Function(w) Not w.Visible)
                 For Each f In Application.OpenForms.OfType(Of Form).Where(Function(w) w.Modal AndAlso w.Visible AndAlso Not shown.Contains(w)).ToArray()
                     shown.Add(f)
                     Dim message = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                     texts.Add(If(message Is Nothing, f.Text, f.Text & ": " & message.GetValue(f)))
-                    f.AcceptButton.PerformClick()
+                    f.BeginInvoke(New MethodInvoker(AddressOf f.AcceptButton.PerformClick))
                 Next
             End Sub
         timer.Start()

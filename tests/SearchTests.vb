@@ -69,7 +69,7 @@ Public Class SearchTests
     End Sub
 
     <Fact>
-    Sub SaveWritesOneLinePerRow()
+    Sub SaveWritesOneLinePerRowAndReportsAFailedWrite()
         OnUI(Sub()
                  Dim file = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".Txt")
                  Search("زاهدان")
@@ -78,6 +78,10 @@ Public Class SearchTests
                  Forms.Lists.ذخیرهبهعنوانفایلمتنیToolStripMenuItem.PerformClick()
                  Assert.Equal("ذخیره: ذخیره شد", dialogs.Last())
                  Assert.Equal("نام استان : سیستان و بلوچستان | نام شهرستان : زاهدان | پیش‌شماره شهرستان : 0541 | پیش‌شماره مرکز استان : 0541 | " & vbNewLine, IO.File.ReadAllText(file))
+                 Using openElsewhere = IO.File.Open(file, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.None)
+                     Forms.Lists.ذخیرهبهعنوانفایلمتنیToolStripMenuItem.PerformClick()
+                 End Using
+                 Assert.Equal("ذخیره: ذخیره نشد", dialogs.Last())
                  IO.File.Delete(file)
              End Sub)
     End Sub
