@@ -241,9 +241,7 @@ Public Class Lists
             ' first so that only a failed write, not a skipped column, reports the file unsaved.
             Err.Clear()
             My.Computer.FileSystem.WriteAllText(SaveFileDialog1.FileName, sa, False)
-            ' 64 shows the information icon, 16 the error icon, 1048576 sets right-to-left reading
-            ' and 524288 right-aligns the text.
-            If Err.Number = 0 Then MsgBox("ذخیره شد", 64 + 1048576 + 524288, "ذخیره") Else MsgBox("ذخیره نشد", 16 + 1048576 + 524288, "ذخیره")
+            If Err.Number = 0 Then MsgBox("ذخیره شد", MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "ذخیره") Else MsgBox("ذخیره نشد", MsgBoxStyle.Critical + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "ذخیره")
         End If
     End Sub
 End Class

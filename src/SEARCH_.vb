@@ -20,7 +20,7 @@ Public Class SEARCH_
             Next
         End If
         If ListBox1.Items.Count = 0 Then
-            MsgBox("شهرستانی با این نام پیدا نشد", 64 + 1048576 + 524288, "جستجو")
+            MsgBox("شهرستانی با این نام پیدا نشد", MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "جستجو")
         Else
             Me.Hide()
             Lists.Show()
