@@ -9,8 +9,7 @@ Partial Public Class Form1
         ' Rnd() returns a value in [0, 1), so Int(Rnd() * 5) + 1 is always 1 to 5. For example,
         ' 0.73 * 5 = 3.65, Int gives 3, and adding 1 picks PictureBox4. If pictures are added or
         ' removed, change the 5 here and the cases below to match.
-        Dim a = Int(Rnd() * 5) + 1
-        Select Case a
+        Select Case Int(Rnd() * 5) + 1
             Case 1
                 Me.BackgroundImage = PictureBox1.Image
             Case 2
