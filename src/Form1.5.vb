@@ -11,7 +11,7 @@ Partial Public Class Form1
         ' The code is read by position, so it is shown only when the list at that index is in the
         ' same order as the cities in ComboBox2. A leading "0" is added to the stored value, so a
         ' stored 21 is shown as 021.
-        Label4.Text = "0" & l.Items.Item(ComboBox2.SelectedIndex)
+        Label4.Text = "0" & countyCodes.Items.Item(ComboBox2.SelectedIndex)
 
 End Sub
     ''' <summary>
@@ -19,7 +19,7 @@ End Sub
     ''' order, so ComboBox2's indexes line up with that list. An empty list leaves the city box
     ''' empty.
     ''' </summary>
-    Private Sub lst(ByVal L1 As ListBox)
+    Private Sub FillCounties(ByVal countyNames As ListBox)
         On Error Resume Next
 
         ' Clearing first keeps cities from the previously chosen province out of the list.
@@ -28,8 +28,8 @@ End Sub
         ' here.
         ComboBox2.Text = ""
 
-        For i = 0 To L1.Items.Count - 1
-            ComboBox2.Items.Add(L1.Items.Item(i))
+        For i = 0 To countyNames.Items.Count - 1
+            ComboBox2.Items.Add(countyNames.Items.Item(i))
         Next
     End Sub
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -38,6 +38,6 @@ End Sub
         ' Randomize seeds Rnd from the system timer, so any Rnd calls give a different sequence on
         ' each run.
         Randomize()
-        bc()
+        ChangeBackground()
     End Sub
 End Class

@@ -4,7 +4,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Sets the form background to one of PictureBox1 to PictureBox5, chosen at random.
     ''' </summary>
-    Private Sub bc()
+    Private Sub ChangeBackground()
         On Error Resume Next
         ' Rnd() returns a value in [0, 1), so Int(Rnd() * 5) + 1 is always 1 to 5. For example,
         ' 0.73 * 5 = 3.65, Int gives 3, and adding 1 picks PictureBox4. If pictures are added or
@@ -26,106 +26,106 @@ Partial Public Class Form1
     Private Sub ComboBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.TextChanged
         On Error Resume Next
         ' This runs on every change to the text. Matching is exact, so partial or unlisted text
-        ' hits no case and leaves l as it was.
+        ' hits no case and leaves countyCodes as it was.
         Select Case ComboBox1.Text
             Case "یزد"
-                ' Each case calls lst with the _N box first and then assigns the matching box to
-                ' l.
-                lst(ListBox1_1)
-                l = ListBox1
+                ' Each case calls FillCounties with the _N box first and then assigns the matching
+                ' box to countyCodes.
+                FillCounties(ListBox1_1)
+                countyCodes = ListBox1
             Case "هرمزگان"
-                lst(ListBox2_2)
-                l = ListBox2
+                FillCounties(ListBox2_2)
+                countyCodes = ListBox2
             Case "مرکزی"
-                lst(ListBox3_3)
-                l = ListBox3
+                FillCounties(ListBox3_3)
+                countyCodes = ListBox3
             Case "مازندران"
-                lst(ListBox4_4)
-                l = ListBox4
+                FillCounties(ListBox4_4)
+                countyCodes = ListBox4
             Case "گیلان"
-                lst(ListBox5_5)
-                l = ListBox5
+                FillCounties(ListBox5_5)
+                countyCodes = ListBox5
             Case "گلستان"
-                lst(ListBox6_6)
-                l = ListBox6
+                FillCounties(ListBox6_6)
+                countyCodes = ListBox6
             Case "کهکیلویه و بویر احمد"
-                lst(ListBox7_7)
-                l = ListBox7
+                FillCounties(ListBox7_7)
+                countyCodes = ListBox7
             Case "کرمان"
-                lst(ListBox8_8)
-                l = ListBox8
+                FillCounties(ListBox8_8)
+                countyCodes = ListBox8
             Case "کردستان"
-                lst(ListBox9_9)
-                l = ListBox9
+                FillCounties(ListBox9_9)
+                countyCodes = ListBox9
             Case "قم"
-                lst(ListBox10_10)
-                l = ListBox10
+                FillCounties(ListBox10_10)
+                countyCodes = ListBox10
             Case "قزوین"
-                lst(ListBox11_11)
-                l = ListBox11
+                FillCounties(ListBox11_11)
+                countyCodes = ListBox11
             Case "فارس"
-                lst(ListBox12_12)
-                l = ListBox12
+                FillCounties(ListBox12_12)
+                countyCodes = ListBox12
             Case "سیستان و بلوچستان"
-                lst(ListBox13_13)
-                l = ListBox13
+                FillCounties(ListBox13_13)
+                countyCodes = ListBox13
             Case "سمنان"
-                lst(ListBox14_14)
-                l = ListBox14
+                FillCounties(ListBox14_14)
+                countyCodes = ListBox14
             Case "زنجان"
-                lst(ListBox15_15)
-                l = ListBox15
+                FillCounties(ListBox15_15)
+                countyCodes = ListBox15
             Case "خوزستان"
-                lst(ListBox16_16)
-                l = ListBox16
+                FillCounties(ListBox16_16)
+                countyCodes = ListBox16
             Case "خراسان شمالی"
-                lst(ListBox17_17)
-                l = ListBox17
+                FillCounties(ListBox17_17)
+                countyCodes = ListBox17
             Case "خراسان رضوی"
-                lst(ListBox18_18)
-                l = ListBox18
+                FillCounties(ListBox18_18)
+                countyCodes = ListBox18
             Case "خراسان جنوبی"
-                lst(ListBox19_19)
-                l = ListBox19
+                FillCounties(ListBox19_19)
+                countyCodes = ListBox19
             Case "چهار محال و بختیاری"
-                lst(ListBox20_20)
-                l = ListBox20
+                FillCounties(ListBox20_20)
+                countyCodes = ListBox20
             Case "تهران"
-                lst(ListBox21_21)
-                l = ListBox21
+                FillCounties(ListBox21_21)
+                countyCodes = ListBox21
             Case "بوشهر"
-                lst(ListBox22_22)
-                l = ListBox22
+                FillCounties(ListBox22_22)
+                countyCodes = ListBox22
             Case "ایلام"
-                lst(ListBox23_23)
-                l = ListBox23
+                FillCounties(ListBox23_23)
+                countyCodes = ListBox23
             Case "اصفهان"
-                lst(ListBox24_24)
-                l = ListBox24
+                FillCounties(ListBox24_24)
+                countyCodes = ListBox24
             Case "اردبیل"
-                lst(ListBox25_25)
-                l = ListBox25
+                FillCounties(ListBox25_25)
+                countyCodes = ListBox25
             Case "آذربایجان غربی"
-                lst(ListBox26_26)
-                l = ListBox26
+                FillCounties(ListBox26_26)
+                countyCodes = ListBox26
             Case "آذربایجان شرقی"
-                lst(ListBox27_27)
-                l = ListBox27
+                FillCounties(ListBox27_27)
+                countyCodes = ListBox27
             Case "کرمانشاه"
-                lst(ListBox28_28)
-                l = ListBox28
+                FillCounties(ListBox28_28)
+                countyCodes = ListBox28
             Case "همدان"
-                lst(ListBox29_29)
-                l = ListBox29
+                FillCounties(ListBox29_29)
+                countyCodes = ListBox29
             Case "لرستان"
-                lst(ListBox30_30)
-                l = ListBox30
+                FillCounties(ListBox30_30)
+                countyCodes = ListBox30
         End Select
     End Sub
 
     ''' <summary>
-    ''' Hide keeps this form alive rather than closing it, so the chosen province and l are still
-    ''' there when it is shown again.
+    ''' Hide keeps this form alive rather than closing it, so the chosen province and countyCodes
+    ''' are still there when it is shown again.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button1.Click
         ' With On Error Resume Next, any error in these handlers is skipped and the click does
@@ -138,7 +138,7 @@ Partial Public Class Form1
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         On Error Resume Next
-        bc()
+        ChangeBackground()
     End Sub
 
     Private Sub Button3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button3.Click

@@ -120,5 +120,5 @@ Partial Public Class Form1
     ''' WithEvents, so no Handles clause can bind to it, and it is Nothing until something assigns
     ''' it.
     ''' </summary>
-    Dim l As ListBox
+    Dim countyCodes As ListBox
 End Class
