@@ -6,17 +6,17 @@ Public Class Form2
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         On Error Resume Next
-        Dim sa
+        Dim lines
         Dim item As ListViewItem
         For Each item In Lists.ListView1.Items
             If Label2.Text = "Yes" Or item.Selected Then
                 For i = 0 To 3
-                    sa &= Lists.ListView1.Columns.Item(i).Text & " : " & item.SubItems.Item(i).Text & " | "
+                    lines &= Lists.ListView1.Columns.Item(i).Text & " : " & item.SubItems.Item(i).Text & " | "
                 Next
-                sa &= vbNewLine
+                lines &= vbNewLine
             End If
         Next
-        My.Computer.Clipboard.SetText(sa)
+        My.Computer.Clipboard.SetText(lines)
         Me.Close()
     End Sub
 

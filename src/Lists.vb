@@ -1,8 +1,8 @@
 Public Class Lists
     ''' <summary>
-    ''' Load and comp share this field. comp reads SEARCH_.ListBox2.Items(i), so it must hold the
-    ''' loop index of the SEARCH_.ListBox1 entry being processed. Setting it anywhere else during
-    ''' Load would pair a list box name with the wrong index.
+    ''' Load and AddRow share this field. AddRow reads SEARCH_.ListBox2.Items(i), so it must hold
+    ''' the loop index of the SEARCH_.ListBox1 entry being processed. Setting it anywhere else
+    ''' during Load would pair a list box name with the wrong index.
     ''' </summary>
     Dim i As Integer
 
@@ -19,7 +19,7 @@ Public Class Lists
         ' names one of Form1's list boxes, and entry i of the second is the county's index inside
         ' that box.
         For i = 0 To SEARCH_.ListBox1.Items.Count - 1
-            comp(SEARCH_.ListBox1.Items(i).ToString)
+            AddRow(SEARCH_.ListBox1.Items(i).ToString)
         Next
     End Sub
     ''' <summary>
@@ -28,10 +28,10 @@ Public Class Lists
     ''' failing lookup is skipped, so the row is left with fewer columns instead of stopping the
     ''' load.
     ''' </summary>
-    Private Sub comp(ByVal ss As String)
+    Private Sub AddRow(ByVal listBoxName As String)
         On Error Resume Next
         Dim k As Integer
-        Select Case ss
+        Select Case listBoxName
             Case "ListBox1_1"
                 ListView1.Items.Add("یزد")
                 ListView1.Items(ListView1.Items.Count - 1).SubItems.Add(Form1.ListBox1_1.Items(SEARCH_.ListBox2.Items(i)))
@@ -156,8 +156,8 @@ Public Class Lists
                 ListView1.Items(ListView1.Items.Count - 1).SubItems.Add("0" & Form1.ListBox30.Items(SEARCH_.ListBox2.Items(i)))
         End Select
         ' This always works on the last row of ListView1, so it depends on the Select above having
-        ' just added that row. If ss matches no Case, no row is added and this loop looks at
-        ' whichever row was added before.
+        ' just added that row. If listBoxName matches no Case, no row is added and this loop looks
+        ' at whichever row was added before.
         For k = 0 To ListBox1.Items.Count - 1
             Select Case ListView1.Items(ListView1.Items.Count - 1).Text
                 ' The province text in each Case must be spelled exactly like the matching entry
@@ -223,24 +223,24 @@ Public Class Lists
 
     Private Sub ذخیرهبهعنوانفایلمتنیToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ذخیرهبهعنوانفایلمتنیToolStripMenuItem.Click
         On Error Resume Next
-        Dim sa
+        Dim lines
         Dim item As ListViewItem
         If SaveFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
             For Each item In ListView1.Items
-                ' This reuses the class field i. comp reads i only while the form loads, so the
+                ' This reuses the class field i. AddRow reads i only while the form loads, so the
                 ' rows already built are not affected. It expects four subitems per row; a missing
                 ' column is skipped by On Error Resume Next.
                 For i = 0 To 3
                     ' Each row is written as "header : value | " four times on one line, followed
                     ' by a line break.
-                    sa &= ListView1.Columns.Item(i).Text & " : " & item.SubItems.Item(i).Text & " | "
+                    lines &= ListView1.Columns.Item(i).Text & " : " & item.SubItems.Item(i).Text & " | "
                 Next
-                sa &= vbNewLine
+                lines &= vbNewLine
             Next
             ' Passing False overwrites any existing file instead of appending to it. Err is cleared
             ' first so that only a failed write, not a skipped column, reports the file unsaved.
             Err.Clear()
-            My.Computer.FileSystem.WriteAllText(SaveFileDialog1.FileName, sa, False)
+            My.Computer.FileSystem.WriteAllText(SaveFileDialog1.FileName, lines, False)
             If Err.Number = 0 Then MsgBox("ذخیره شد", MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "ذخیره") Else MsgBox("ذخیره نشد", MsgBoxStyle.Critical + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "ذخیره")
         End If
     End Sub
