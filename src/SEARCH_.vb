@@ -10,10 +10,10 @@ Public Class SEARCH_
         ListBox2.Items.Clear()
         If TextBox1.Text <> "" Then
             For n = 1 To 30
-                Dim b As ListBox = Form1.Controls("ListBox" & n & "_" & n)
-                For k = 0 To b.Items.Count - 1
-                    If b.Items(k).ToString.Contains(TextBox1.Text) Then
-                        ListBox1.Items.Add(b.Name)
+                Dim countyNames As ListBox = Form1.Controls("ListBox" & n & "_" & n)
+                For k = 0 To countyNames.Items.Count - 1
+                    If countyNames.Items(k).ToString.Contains(TextBox1.Text) Then
+                        ListBox1.Items.Add(countyNames.Name)
                         ListBox2.Items.Add(k)
                     End If
                 Next
